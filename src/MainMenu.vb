@@ -29,22 +29,26 @@ Public Class MainMenu
         TextBox2.Text = My.Settings.dialogbox
         rutaAudio = My.Settings.ruta_audio
         rutaImg = My.Settings.ruta_sprites
-        If TextBox1.Text <> "" And TextBox3.Text <> "" Then
+        If TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
             Button2.Enabled = True
         Else
             Button2.Enabled = False
         End If
+        ' Off the UI thread, so that the window is not held up while the check waits for an answer.
+        If My.Settings.autoupdate Then
+            Task.Run(Sub() autoupdate5.comprobarUpdate(False))
+        End If
     End Sub
 
     ''' <summary>
-    ''' Enables Dictar only when both folder boxes hold a path, and saves the audio folder so it is
-    ''' restored at the next launch.
+    ''' Enables Dictar only when both folder boxes hold a path (or the sound folder alone, with the
+    ''' sprite bank off), and saves the audio folder so it is restored at the next launch.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         FolderBrowserDialog1.ShowDialog()
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
         rutaAudio = FolderBrowserDialog1.SelectedPath
-        If TextBox1.Text <> "" And TextBox3.Text <> "" Then
+        If TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
             Button2.Enabled = True
         Else
             Button2.Enabled = False
@@ -92,7 +96,7 @@ Public Class MainMenu
         FolderBrowserDialog1.ShowDialog()
         TextBox3.Text = FolderBrowserDialog1.SelectedPath
         rutaImg = FolderBrowserDialog1.SelectedPath
-        If TextBox1.Text <> "" And TextBox3.Text <> "" Then
+        If TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
             Button2.Enabled = True
         Else
             Button2.Enabled = False
@@ -103,6 +107,7 @@ Public Class MainMenu
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ajustes.ShowDialog()
+        Button2.Enabled = Not voiceEngine.Enabled And TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False)
     End Sub
 
     Private Sub voiceEngine_Tick(sender As Object, e As EventArgs) Handles voiceEngine.Tick
@@ -149,7 +154,7 @@ Public Class MainMenu
                     toneMode = "surprised"
                 End If
 
-                If firstTimeSpriteChangeFlag = False Then
+                If firstTimeSpriteChangeFlag = False And My.Settings.usar_bancoSprites Then
                     Try
                         PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_talk.gif")
                     Catch ex As Exception
@@ -160,7 +165,7 @@ Public Class MainMenu
                 End If
                 For Each SPECIALCHARITEM In SPECIALCHAR
                     If item.Contains(SPECIALCHARITEM) Then
-                        currentWord = item.Replace(SPECIALCHARITEM, "")  '  removes the extra punctuation and tone indicators
+                        currentWord = currentWord.Replace(SPECIALCHARITEM, "")  '  removes the extra punctuation and tone indicators
                     End If
                 Next
 
@@ -171,16 +176,20 @@ Public Class MainMenu
                 ' sound, and any pause flag it set carries into the next word.
                 If waitIndex = 0 And currentWord = "" Then
                     locationIndex += 1
+                Else
+                    My.Settings.est_palabras += 1
                 End If
             Else                       'CURRENT WORD IS SET
                 If waitIndex <= 0 Then 'END of current word, go to next word
-                    Try
-                        PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_standby.gif")
-                    Catch ex As Exception
-                        MsgBox("Se ha producido un error." & vbNewLine &
-                "No existe o no se ha podido cargar uno o varios de los archivos de imagen necesarios con estos parámetros:" & vbNewLine &
-                toneMode & "_standby.gif")
-                    End Try
+                    If My.Settings.usar_bancoSprites Then
+                        Try
+                            PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_standby.gif")
+                        Catch ex As Exception
+                            MsgBox("Se ha producido un error." & vbNewLine &
+                    "No existe o no se ha podido cargar uno o varios de los archivos de imagen necesarios con estos parámetros:" & vbNewLine &
+                    toneMode & "_standby.gif")
+                        End Try
+                    End If
                     ' Each tick with a pause pending waits 250 ms and counts down. A comma adds
                     ' about 250 ms, a period 500 ms and an ellipsis 750 ms before the next word
                     ' starts.
@@ -195,7 +204,7 @@ Public Class MainMenu
                     End If
                 Else
                     ' Switches back from standby once per word rather than on every clip.
-                    If shouldChangeSprite = True Then
+                    If shouldChangeSprite = True And My.Settings.usar_bancoSprites Then
                         Try
                             PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_talk.gif")
                         Catch ex As Exception
@@ -246,13 +255,15 @@ Public Class MainMenu
             End If
         Else
             'last cycle, reset everything
-            Try
-                PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_standby.gif")
-            Catch ex As Exception
-                MsgBox("Se ha producido un error." & vbNewLine &
-    "No existe o no se ha podido cargar uno o varios de los archivos de imagen necesarios con estos parámetros:" & vbNewLine &
-                toneMode & "_standby.gif")
-            End Try
+            If My.Settings.usar_bancoSprites Then
+                Try
+                    PictureBox1.Image = System.Drawing.Image.FromFile(rutaImg & "/" & toneMode & "_standby.gif")
+                Catch ex As Exception
+                    MsgBox("Se ha producido un error." & vbNewLine &
+        "No existe o no se ha podido cargar uno o varios de los archivos de imagen necesarios con estos parámetros:" & vbNewLine &
+                    toneMode & "_standby.gif")
+                End Try
+            End If
 
             ' Clears the run so the next Dictar click starts from the first word; Button2 sets the
             ' tone again there.
