@@ -42,13 +42,14 @@ Public Class MainMenu
 
     ''' <summary>
     ''' Enables Dictar only when both folder boxes hold a path (or the sound folder alone, with the
-    ''' sprite bank off), and saves the audio folder so it is restored at the next launch.
+    ''' sprite bank off) and no run is going on, and saves the audio folder so it is restored at the
+    ''' next launch. A cancelled dialog changes nothing.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
         rutaAudio = FolderBrowserDialog1.SelectedPath
-        If TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
+        If Not voiceEngine.Enabled And TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
             Button2.Enabled = True
         Else
             Button2.Enabled = False
@@ -58,7 +59,7 @@ Public Class MainMenu
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If My.Settings.ruta_audio <> "" Then
+        If My.Settings.ruta_audio <> "" And IO.Directory.Exists(rutaAudio) Then
             If My.Settings.ruta_sprites <> "" Or My.Settings.usar_bancoSprites = False Then
                 If TextBox2.Text <> "" Then
                     textoRaw = TextBox2.Text
@@ -93,10 +94,10 @@ Public Class MainMenu
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
         TextBox3.Text = FolderBrowserDialog1.SelectedPath
         rutaImg = FolderBrowserDialog1.SelectedPath
-        If TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
+        If Not voiceEngine.Enabled And TextBox1.Text <> "" And (TextBox3.Text <> "" Or My.Settings.usar_bancoSprites = False) Then
             Button2.Enabled = True
         Else
             Button2.Enabled = False
@@ -231,6 +232,10 @@ Public Class MainMenu
                         End If
                     Next
                     If groupFinal.Count < 1 Then
+                        ' Ends the run at the next tick and gives the whole dialog back to the box.
+                        TextBox2.Text = textoRaw
+                        currentWord = ""
+                        locationIndex = textoSplit.Count
                         MsgBox("Se ha producido un error." & vbNewLine &
                     "No existe uno o varios de los archivos de audio necesarios con estos parámetros:" & vbNewLine &
                     "_" & toneMode & "_per_" & vbNewLine & "_" & toneMode & "_mid_")

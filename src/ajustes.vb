@@ -24,7 +24,7 @@ Public Class ajustes
         Dim prq As MsgBoxResult = MsgBox("¿Estas seguro que quieres restablecer de fabrica el programa?" & vbNewLine & vbNewLine &
                        "Esto borrara todas tus ajustes y estadísticas y lo restablecerá por defecto." & vbNewLine & vbNewLine &
                        "¿Quieres continuar?",
-            MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Restablecer de fabrica")
+            MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Restablecer de fabrica")
         If prq = MsgBoxResult.Yes Then
             ' Save must run before Restart, or the defaults would not be written to disk before
             ' the process exits.
@@ -38,7 +38,7 @@ Public Class ajustes
 
 #Region "Actualizaciones"
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        updateCheck.RunWorkerAsync()
+        If Not updateCheck.IsBusy Then updateCheck.RunWorkerAsync()
     End Sub
 
 #End Region
@@ -111,7 +111,7 @@ Public Class ajustes
                 Dim prq As MsgBoxResult = MsgBox("¿Estás seguro que quieres desactivar el uso de bancos de expresiones?" _
                                                  & vbNewLine & vbNewLine &
                        "La animación de dialogo del avatar de la voz se desactivará.",
-            MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Desactivar banco de expresiones")
+            MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Desactivar banco de expresiones")
                 If prq = MsgBoxResult.Yes Then
                     My.Settings.usar_bancoSprites = False
                 Else

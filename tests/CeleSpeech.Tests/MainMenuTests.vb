@@ -27,6 +27,36 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub Dictar_WithTheSoundFolderGoneAsksForAnotherOne()
+        Dim sonidos = CarpetaSonidos()
+        Using avisos As New Avisos(), menu = AbrirMenu(sonidos, CarpetaSprites())
+            IO.Directory.Delete(sonidos, True)
+            menu.TextBox2.Text = "hola"
+            menu.Button2.PerformClick()
+
+            Assert.False(menu.voiceEngine.Enabled)
+            Assert.Contains("carpeta de sonidos", Assert.Single(avisos.Textos))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Dictar_WithoutClipsForAToneShowsTheErrorOnceAndEnds()
+        Dim sonidos = CarpetaSonidos()
+        For Each clip In IO.Directory.GetFiles(sonidos, "*_angry_*")
+            IO.File.Delete(clip)
+        Next
+        Using avisos As New Avisos(), menu = AbrirMenu(sonidos, CarpetaSprites()),
+              segundoAviso As New Threading.Timer(Sub() If avisos.Textos.Count > 1 Then menu.BeginInvoke(Sub() menu.voiceEngine.Enabled = False),
+                                                  Nothing, 200, 200)
+            Dictar(menu, "hola #ANG#mundo")
+
+            Assert.Contains("_angry_per_", Assert.Single(avisos.Textos))
+            Assert.Equal("hola #ANG#mundo", menu.TextBox2.Text)
+            Assert.True(menu.Button2.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Dictar_StripsEveryTagAndMarkBeforeCountingClips()
         Using menu = AbrirMenu(CarpetaSonidos(), CarpetaSprites())
             ' hola, not hola, with its comma: two clips.
