@@ -23,7 +23,7 @@ Public Class MainMenu
     Dim shouldChangeSpriteSpecialChar As Boolean
     Dim firstTimeSpriteChangeFlag As Boolean = False
     Dim speechInterval As Integer
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MainMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBox1.Text = My.Settings.ruta_audio
         TextBox3.Text = My.Settings.ruta_sprites
         TextBox2.Text = My.Settings.dialogbox

@@ -6,7 +6,7 @@ Public Class ajustes
     ''' Stays True until Load finishes, so that Load filling CheckBox1 does not raise the
     ''' confirmation prompt in CheckBox1_CheckedChanged.
     ''' </summary>
-    Private applySettings As Boolean = True
+    Private loadingSettings As Boolean = True
 #End Region
 
 #Region "Menú de Ajustes"
@@ -105,7 +105,7 @@ Public Class ajustes
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
-        If Not applySettings Then
+        If Not loadingSettings Then
             ' The checkbox is inverted: checked means the sprite bank is not used.
             If CheckBox1.Checked = True Then
                 Dim prq As MsgBoxResult = MsgBox("¿Estás seguro que quieres desactivar el uso de bancos de expresiones?" _
@@ -145,6 +145,6 @@ Public Class ajustes
         Label24.Text = "Versión: " + My.Application.Info.Version.ToString
         Label17.Text = "v" + My.Application.Info.Version.ToString
         ' From here on, checkbox changes come from the user and are applied to settings.
-        applySettings = False
+        loadingSettings = False
     End Sub
 End Class
