@@ -1,4 +1,3 @@
-Imports NAudio
 Imports NAudio.Wave
 
 Public Class MainMenu
@@ -246,7 +245,7 @@ Public Class MainMenu
                         ' closes the file before it is played.
                         If My.Settings.ve_delayPalabra = 0 Then ' interpret delay when set to auto
                             Using retWave As New WaveFileReader(groupFinal(rngNumber))
-                                voiceEngine.Interval = (retWave.TotalTime.TotalMilliseconds) + 20
+                                voiceEngine.Interval = retWave.TotalTime.TotalMilliseconds + 20
                             End Using
                         Else
                             voiceEngine.Interval = My.Settings.ve_delayPalabra
@@ -275,7 +274,7 @@ Public Class MainMenu
             textoRaw = ""
             textoSplit = {}
             flagCommaDot3Dot = 0
-            toneMode = 0
+            toneMode = ""
             waitIndex = 0
             locationIndex = 0
             item = ""
