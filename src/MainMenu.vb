@@ -35,7 +35,7 @@ Public Class MainMenu
         End If
         ' Off the UI thread, so that the window is not held up while the check waits for an answer.
         If My.Settings.autoupdate Then
-            Task.Run(Sub() autoupdate5.comprobarUpdate(False))
+            Task.Run(Sub() autoupdate.comprobarUpdate(False))
         End If
     End Sub
 

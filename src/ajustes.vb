@@ -68,7 +68,7 @@ Public Class ajustes
 
 #Region "Background Thread"
     Private Sub updateCheck_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles updateCheck.DoWork
-        autoupdate5.comprobarUpdate(True)
+        autoupdate.comprobarUpdate(True)
     End Sub
 #End Region
 

@@ -1,4 +1,4 @@
-Public Class Autoupdate5Tests
+Public Class AutoupdateTests
     ''' <summary>
     ''' Runs iniciar, which starts the check off the UI thread as the program does, against a server
     ''' on 127.0.0.1 that answers once with versionPublicada. Returns the texts of the message boxes
@@ -33,13 +33,13 @@ Public Class Autoupdate5Tests
 
     <Fact>
     Public Sub ReportsANewerVersion()
-        Dim avisos = Comprobar("9.1.0" & vbLf, Function() Task.Run(Sub() autoupdate5.comprobarUpdate(False)))
+        Dim avisos = Comprobar("9.1.0" & vbLf, Function() Task.Run(Sub() autoupdate.comprobarUpdate(False)))
         Assert.Contains("9.1.0", Assert.Single(avisos))
     End Sub
 
     <Fact>
     Public Sub TheSameVersionShowsNothingAtStart()
-        Assert.Empty(Comprobar(GetType(MainMenu).Assembly.GetName().Version.ToString(), Function() Task.Run(Sub() autoupdate5.comprobarUpdate(False))))
+        Assert.Empty(Comprobar(GetType(MainMenu).Assembly.GetName().Version.ToString(), Function() Task.Run(Sub() autoupdate.comprobarUpdate(False))))
     End Sub
 
     <Fact>

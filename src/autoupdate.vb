@@ -2,7 +2,7 @@
 ''' Compares the newest version, a plain text file holding a version number such as 1.1.0 at the
 ''' url_actualizacion setting, with this build's version.
 ''' </summary>
-Module autoupdate5
+Module autoupdate
     ''' <summary>
     ''' A newer version is always reported. When avisarSiempre is False (the check at start), an
     ''' up-to-date program or a failed check shows nothing.
